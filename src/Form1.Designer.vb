@@ -461,7 +461,7 @@ Partial Class Form1
         'DateSelector
         '
         Me.DateSelector.BackColor = System.Drawing.SystemColors.Window
-        Me.DateSelector.DataBindings.Add(New System.Windows.Forms.Binding("SelectionRange", Me.BindingSource1, "Date", True))
+        Me.DateSelector.DataBindings.Add(New System.Windows.Forms.Binding("SelectionStart", Me.BindingSource1, "Date", True))
         Me.DateSelector.Location = New System.Drawing.Point(3, 17)
         Me.DateSelector.Name = "DateSelector"
         Me.DateSelector.TabIndex = 1

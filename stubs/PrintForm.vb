@@ -1,0 +1,47 @@
+' Stand-in for Microsoft.VisualBasic.PowerPacks.Printing.PrintForm, which can't be had here.
+' It holds only the members that ObteRel calls: Print puts an image of Form on one page
+' through System.Drawing.Printing, or shows that page in a print preview window.
+Imports System.ComponentModel
+Imports System.Drawing
+Imports System.Drawing.Printing
+Imports System.Windows.Forms
+
+Namespace Microsoft.VisualBasic.PowerPacks.Printing
+
+    Public Class PrintForm
+        Inherits Component
+
+        Public Property Form As Form
+        Public Property PrintAction As PrintAction
+        ' The printer to use; Nothing means the default printer.
+        Public Property PrinterSettings As PrinterSettings
+        ' The file written when PrintAction is PrintToFile.
+        Public Property PrintFileName As String
+
+        Public Sub New(ByVal container As IContainer)
+            container.Add(Me)
+        End Sub
+
+        Public Sub Print()
+            Dim image As New Bitmap(Form.Width, Form.Height)
+            Form.DrawToBitmap(image, New Rectangle(Point.Empty, image.Size))
+            Dim document As New PrintDocument()
+            If PrinterSettings IsNot Nothing Then document.PrinterSettings = PrinterSettings
+            If PrintAction = PrintAction.PrintToFile Then
+                document.PrinterSettings.PrintToFile = True
+                document.PrinterSettings.PrintFileName = PrintFileName
+            End If
+            AddHandler document.PrintPage, Sub(sender, e) e.Graphics.DrawImage(image, e.MarginBounds.Location)
+            If PrintAction = PrintAction.PrintToPreview Then
+                Using preview As New PrintPreviewDialog()
+                    preview.Document = document
+                    preview.ShowDialog(Form)
+                End Using
+            Else
+                document.Print()
+            End If
+        End Sub
+
+    End Class
+
+End Namespace
