@@ -23,15 +23,24 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
         End Sub
 
         Public Sub Print()
-            Dim image As New Bitmap(Form.Width, Form.Height)
-            Form.DrawToBitmap(image, New Rectangle(Point.Empty, image.Size))
+            ' Copied from the screen, because Mono's DrawToBitmap leaves out child controls;
+            ' pending paints run first, so a menu that has just closed is not in the copy.
+            Application.DoEvents()
+            Dim area As Rectangle = Form.RectangleToScreen(Form.ClientRectangle)
+            Dim image As New Bitmap(area.Width, area.Height)
+            Graphics.FromImage(image).CopyFromScreen(area.Location, Point.Empty, area.Size)
             Dim document As New PrintDocument()
             If PrinterSettings IsNot Nothing Then document.PrinterSettings = PrinterSettings
             If PrintAction = PrintAction.PrintToFile Then
                 document.PrinterSettings.PrintToFile = True
                 document.PrinterSettings.PrintFileName = PrintFileName
             End If
-            AddHandler document.PrintPage, Sub(sender, e) e.Graphics.DrawImage(image, e.MarginBounds.Location)
+            AddHandler document.PrintPage,
+                Sub(sender, e)
+                    ' Shrunk to the page's margins where the form is wider than they are.
+                    Dim scale As Single = Math.Min(1.0F, CSng(e.MarginBounds.Width / image.Width))
+                    e.Graphics.DrawImage(image, e.MarginBounds.X, e.MarginBounds.Y, image.Width * scale, image.Height * scale)
+                End Sub
             If PrintAction = PrintAction.PrintToPreview Then
                 Using preview As New PrintPreviewDialog()
                     preview.Document = document
