@@ -4,7 +4,6 @@
 Imports System.ComponentModel
 Imports System.Drawing
 Imports System.Drawing.Printing
-Imports System.Windows.Forms
 
 Namespace Microsoft.VisualBasic.PowerPacks.Printing
 
@@ -15,7 +14,7 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
         Public Property PrintAction As PrintAction
         ' The printer to use; Nothing means the default printer.
         Public Property PrinterSettings As PrinterSettings
-        ' The file written when PrintAction is PrintToFile.
+        ' Set by the designer; no job of ObteRel prints to a file.
         Public Property PrintFileName As String
 
         Public Sub New(ByVal container As IContainer)
@@ -31,10 +30,6 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
             Graphics.FromImage(image).CopyFromScreen(area.Location, Point.Empty, area.Size)
             Dim document As New PrintDocument()
             If PrinterSettings IsNot Nothing Then document.PrinterSettings = PrinterSettings
-            If PrintAction = PrintAction.PrintToFile Then
-                document.PrinterSettings.PrintToFile = True
-                document.PrinterSettings.PrintFileName = PrintFileName
-            End If
             AddHandler document.PrintPage,
                 Sub(sender, e)
                     ' Shrunk to the page's margins where the form is wider than they are.

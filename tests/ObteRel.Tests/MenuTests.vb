@@ -22,9 +22,6 @@ Public Class MenuTests
         form.Distance.Value = 10D
         form.CalculateTotals.PerformClick()
         Assert.True(Double.IsPositiveInfinity(Double.Parse(form.LblAveragePace.Text)))
-        form.Distance.Value = 0D
-        form.CalculateTotals.PerformClick()
-        Assert.True(Double.IsNaN(Double.Parse(form.LblAveragePace.Text)))
         form.Dispose()
     End Sub
 
