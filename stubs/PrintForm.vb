@@ -27,7 +27,9 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
             Application.DoEvents()
             Dim area As Rectangle = Form.RectangleToScreen(Form.ClientRectangle)
             Dim image As New Bitmap(area.Width, area.Height)
-            Graphics.FromImage(image).CopyFromScreen(area.Location, Point.Empty, area.Size)
+            Using copy As Graphics = Graphics.FromImage(image)
+                copy.CopyFromScreen(area.Location, Point.Empty, area.Size)
+            End Using
             Dim document As New PrintDocument()
             If PrinterSettings IsNot Nothing Then document.PrinterSettings = PrinterSettings
             AddHandler document.PrintPage,
