@@ -84,6 +84,9 @@ Public Class Form1
 
     Private Sub SaveDiary()
 
+        ' File > Exit and the close box leave the focus where it was, so the focused field's
+        ' binding takes its value here, before the diary is written.
+        Me.ValidateChildren()
         ' FileMode.Create truncates any existing file, so each save rewrites the whole diary.
         Dim FileStream As New FileStream(FilePath, FileMode.Create)
         DiaryDS1.WriteXml(FileStream)

@@ -34,7 +34,6 @@ Public Class MenuTests
         For Each closing In closings
             Dim form As ObteRel.Form1 = Open(Entries("2026-03-02|07:30|Hills|5.5|Trail|High|Miles|1|45|10|Snow"))
             Enter(form.EntryInfo, closing.Key, "Text")
-            form.CalculateTotals.Focus()
             Assert.Equal("ObteRel Data Saved", Dismiss(Sub() closing.Value.Invoke(form)))
             form.Dispose()
             Dim again As ObteRel.Form1 = Open(IO.File.ReadAllText(DataFile))
