@@ -180,9 +180,9 @@ Public Class Form1
 
     Private Sub PrintPreviewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintPreviewToolStripMenuItem.Click
 
-        ' This setting stays in effect, so later Print calls also preview.
         PrintForm1.PrintAction = Drawing.Printing.PrintAction.PrintToPreview
         PrintForm1.Print()
+        PrintForm1.PrintAction = Drawing.Printing.PrintAction.PrintToPrinter
 
     End Sub
 

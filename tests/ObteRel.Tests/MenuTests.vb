@@ -61,10 +61,9 @@ Public Class MenuTests
     End Sub
 
     <Fact>
-    Public Sub PrintPreviewShowsThePageAndLaterPrintsPreviewToo()
+    Public Sub PrintPreviewShowsThePage()
         Dim form As ObteRel.Form1 = Open()
         Assert.Equal("PrintPreviewDialog", Dismiss(Sub() form.PrintPreviewToolStripMenuItem.PerformClick()))
-        Assert.Equal("PrintPreviewDialog", Dismiss(Sub() form.PrintToolStripMenuItem.PerformClick()))
         form.Dispose()
     End Sub
 
