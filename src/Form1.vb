@@ -162,7 +162,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WeatherType.SelectedIndexChanged
+    Private Sub WeatherType_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WeatherType.SelectedIndexChanged
 
     End Sub
 
